@@ -1,0 +1,390 @@
+Imports FireSharp.Config
+Imports FireSharp.Response
+Imports FireSharp.Interfaces
+Imports Newtonsoft.Json
+Imports Newtonsoft.Json.Linq
+Imports Yort.Ntp
+Imports System.ComponentModel
+Imports RestSharp
+Imports Guna.UI2.WinForms
+
+Public Class Main
+    ''' <summary>
+    ''' Prices for the chosen model (EngineC*, BodyC*, crash1, epoxyrepair, tyreprice) are filled in
+    ''' when a model is picked. Material prices are filled in once at load.
+    ''' </summary>
+    Dim TransactionID As Integer = 0, rubberprice As Integer, glassprice As Integer, EngineC1 As Integer, EngineC2 As Integer, EngineC3 As Integer, EngineC4 As Integer, EngineC5 As Integer, BodyC1 As Integer, BodyC2 As Integer, BodyC3 As Integer, BodyC4 As Integer, BodyC5 As Integer
+    Dim crash1 As Integer, epoxyrepair As Integer, tyreprice As Integer, engineglass1 As Integer, engineglass2 As Integer, engineglass3 As Integer, engineglass4 As Integer, engineglass5 As Integer, bodyprice1 As Integer, bodyprice2 As Integer, bodyprice3 As Integer, bodyprice4 As Integer, bodyprice5 As Integer, Scrap As Integer
+    Dim mathprofit As Integer = 0
+    Dim mathprice As Integer = 0
+    ''' <summary>
+    ''' A snapshot of the form is taken on the UI thread before the worker starts, so DoWork reads
+    ''' these fields and not the controls.
+    ''' </summary>
+    Dim plate As Object, platenumber As Object, customer As Object, materialcost As Object, profit As Object, vehiclecost As Object, Vehiclerepaired As Object, engined As Object, tyrerepaired As Object
+    Dim timeStamp As String
+    Dim Engineproduct As AutoCompleteStringCollection = New AutoCompleteStringCollection()
+    ReadOnly repairedBy As Object = Login.Uname
+
+    ReadOnly config As New FirebaseConfig With {
+           .AuthSecret = "YOUR_FIREBASE_AUTH_SECRET",
+           .BasePath = "https://billing-db.example/"
+       }
+    Dim client As IFirebaseClient
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Try
+            client = New FireSharp.FirebaseClient(config)
+            Dim res As FirebaseResponse
+            res = client.Get("Dph3EMTaGNsVACeABMF")
+            Dim rec As Dictionary(Of String, GetCategory) = JsonConvert.DeserializeObject(Of Dictionary(Of String, GetCategory))(res.Body.ToString())
+            ' Filling the model list comes first. The Reset button's SelectedIndex = 0 on
+            ' Guna2ComboBox1 throws when this list is empty.
+            FetchData(rec)
+            Dim res_material As FirebaseResponse = client.Get("AJ5MkAs1wHQVLFNUkq0p")
+            Dim rec_material As Dictionary(Of String, MaterialPrice) = JsonConvert.DeserializeObject(Of Dictionary(Of String, MaterialPrice))(res.Body.ToString())
+            GetMaterialPrice(rec_material)
+            ' A failure here only loses the model-name suggestions. The damage lists below are
+            ' still set to their defaults.
+            Try
+                Dim mRestClient = New RestSharp.RestClient()
+                Dim mRestRequest = New RestSharp.RestRequest(Login.VnmAPI) With {.Method = Method.Get}
+                Dim taskRestResponse = mRestClient.Execute(mRestRequest)
+                LoadDatamaster(taskRestResponse)
+
+            Catch ex As Exception
+                Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+                Guna2MessageDialog1.Show("WPq4LUxh6EtcBLk8QHMY")
+                'Error Occured In Getting data from API
+            End Try
+            ' Index 0 is "None" or "0" in every damage list, which Add Material treats as nothing
+            ' to charge.
+            Guna2ComboBox2.SelectedIndex = 0
+            Guna2ComboBox3.SelectedIndex = 0
+            Guna2ComboBox6.SelectedIndex = 0
+            Guna2ComboBox7.SelectedIndex = 0
+            Guna2ComboBox8.SelectedIndex = 0
+        Catch ex As Exception
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show(ex.ToString())
+        End Try
+    End Sub
+
+    Private Sub LoadDatamaster(ByVal taskResult As Object)
+        Try
+            Dim responsex As JToken = JToken.Parse(taskResult.Content)("ROOT_KEY")
+
+            For Each item As JToken In responsex("A")
+                Engineproduct.Add(item("Name").ToString())
+            Next
+            For Each item As JToken In responsex("B")
+                Engineproduct.Add(item("Name").ToString())
+            Next
+
+            For Each itema As JToken In responsex("M")
+                Engineproduct.Add(itema("Name").ToString())
+            Next
+            Guna2TextBox1.AutoCompleteCustomSource = Engineproduct
+        Catch ex As Exception
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show(ex.ToString())
+            'Error occured in retrieving main material API
+        End Try
+    End Sub
+
+    Private Sub Guna2GradientButton2_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton2.Click
+        TransactionID = 0
+        Guna2TextBox1.Text = "" 'Model Name
+        Guna2TextBox2.Text = "" 'Plate Number
+        Guna2TextBox7.Text = ""
+        ' The integer 0 is converted to the text "0", which matches the designer defaults and
+        ' passes the empty check on save.
+        Guna2TextBox3.Text = 0
+        Guna2TextBox4.Text = 0
+        Guna2TextBox5.Text = 0
+
+        Guna2TextBox6.Text = ""
+
+        ' If the index changes, this raises SelectedIndexChanged, which fetches the first model's
+        ' prices again and re-enables the damage lists.
+        Guna2ComboBox1.SelectedIndex = 0
+        Guna2ComboBox2.SelectedIndex = 0
+        Guna2ComboBox3.SelectedIndex = 0
+        Guna2ComboBox6.SelectedIndex = 0
+        Guna2ComboBox7.SelectedIndex = 0
+        Guna2ComboBox8.SelectedIndex = 0
+    End Sub
+
+    Private Sub Guna2GradientButton1_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton1.Click
+        ' Every text box and the model must be non-blank. The three totals start as "0", so they
+        ' pass unless cleared by hand.
+        If String.IsNullOrWhiteSpace(Guna2TextBox1.Text) OrElse String.IsNullOrWhiteSpace(Guna2TextBox2.Text) OrElse String.IsNullOrWhiteSpace(Guna2TextBox3.Text) OrElse String.IsNullOrWhiteSpace(Guna2TextBox4.Text) OrElse String.IsNullOrWhiteSpace(Guna2TextBox5.Text) OrElse String.IsNullOrWhiteSpace(Guna2TextBox6.Text) OrElse String.IsNullOrWhiteSpace(Guna2TextBox7.Text) OrElse String.IsNullOrWhiteSpace(Guna2ComboBox1.Text) Then
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show("One Or More Field Is Empty! Please Ensure That All The Flags Are Filled Before Submitting The Record") 'one or more field is empty
+        Else
+            If Login.Internetstatus() Then
+                Guna2MessageDialog1.Buttons = MessageDialogButtons.YesNo
+                Dim messageresult As MsgBoxResult = Guna2MessageDialog1.Show("Save & Create Reciept?", "Warning")
+                If messageresult = MsgBoxResult.Yes Then
+                    plate = Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + " "
+                    platenumber = Guna2TextBox2.Text
+                    customer = Guna2TextBox7.Text
+                    materialcost = Guna2TextBox3.Text
+                    profit = Guna2TextBox4.Text
+                    vehiclecost = Guna2TextBox5.Text
+                    engined = Guna2ComboBox2.Text
+                    tyrerepaired = Guna2ComboBox3.Text
+                    Vehiclerepaired = Guna2TextBox6.Text
+                    ' Stays disabled until RunWorkerCompleted turns it back on.
+                    Login.Guna2ControlBox1.Enabled = False
+                    ' A click while a save is still running starts no second save.
+                    If BackgroundWorker1.IsBusy Then
+                        BackgroundWorker1.CancelAsync()
+                        Exit Sub
+                    Else
+                        BackgroundWorker1.RunWorkerAsync()
+                        Guna2WinProgressIndicator1.Visible = True
+                        Guna2WinProgressIndicator1.Start()
+                        ' The chat message is sent from the UI thread right after the worker
+                        ' starts, without waiting for the save result.
+                        Dim webHook As New dWebHook
+                        webHook.WebHook = Login.Webhk
+                        webHook.SendMessage("**Mosleys Billing Reciept for** " + Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + "  **updated By** " + Guna2TextBox2.Text + " **VehicleCost** " + Guna2TextBox7.Text + " **Engine Cost** " + Guna2TextBox3.Text + " **EngineUsed** " + Guna2TextBox4.Text + " **BodyCost** " + Guna2TextBox5.Text + " **Total Paid** " + Guna2ComboBox2.Text + " **Tyrerepaired** " + Guna2ComboBox3.Text + " **MaterialsUsed** " + Guna2TextBox6.Text + " **By** " + Login.did.ToString())
+                    End If
+                End If
+            Else
+                Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+                Guna2MessageDialog1.Show("Failed To Connect To Internet! Please Check Your Internet Connection Then Try Again")
+                Exit Sub
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Prices are fetched each time the model changes. If the fetch throws, the damage lists keep
+    ''' their previous enabled state.
+    ''' </summary>
+    Private Sub Guna2ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Guna2ComboBox1.SelectedIndexChanged
+        Try
+            Dim res As FirebaseResponse = client.Get("IQitmvUk03PZPNh9CoGM" & Guna2ComboBox1.Text)
+            Dim result As GetCategory = New GetCategory
+            result = res.ResultAs(Of GetCategory)()
+            EngineC1 = result.Engine1
+            EngineC2 = result.Engine2
+            EngineC3 = result.Engine3
+            EngineC4 = result.Engine4
+            EngineC5 = result.Engine5
+            BodyC1 = result.Body1
+            BodyC2 = result.Body2
+            BodyC3 = result.Body3
+            BodyC4 = result.Body4
+            BodyC5 = result.Body5
+            crash1 = result.Door
+            epoxyrepair = result.Window
+            tyreprice = result.Tyre
+            Guna2ComboBox2.Enabled = True
+            Guna2ComboBox3.Enabled = True
+            Guna2ComboBox6.Enabled = True
+            Guna2ComboBox7.Enabled = True
+            Guna2ComboBox8.Enabled = True
+
+            ' For these two models the door and window counts are reset to 0 before being
+            ' disabled, so earlier picks are not charged.
+            If Guna2ComboBox1.Text = "Bentley Crew Ute" Or Guna2ComboBox1.Text = "V8 Crew Cab Ute" Then
+                Guna2ComboBox6.SelectedIndex = 0
+                Guna2ComboBox7.SelectedIndex = 0
+                Guna2ComboBox6.Enabled = False
+                Guna2ComboBox7.Enabled = False
+            Else
+
+            End If
+        Catch ex As Exception
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show(ex.ToString())
+        End Try
+    End Sub
+
+    Public Sub GetMaterialPrice(records As Dictionary(Of String, MaterialPrice))
+        Try
+            Dim res As FirebaseResponse = client.Get("AJ5MkAs1wHQVLFNUkq0p")
+            Dim result As MaterialPrice = New MaterialPrice
+            result = res.ResultAs(Of MaterialPrice)
+            glassprice = result.Glass
+            rubberprice = result.Rubber
+            Scrap = result.Scrap
+            engineglass1 = result.EMC1
+            engineglass2 = result.EMC2
+            engineglass3 = result.EMC3
+            engineglass4 = result.EMC4
+            engineglass5 = result.EMC5
+            bodyprice1 = result.BMC1
+            bodyprice2 = result.BMC2
+            bodyprice3 = result.BMC3
+            bodyprice4 = result.BMC4
+            bodyprice5 = result.BMC5
+        Catch ex As Exception
+            'Not Important
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds one entry per record in dictionary order, with duplicate names added as they are.
+    ''' </summary>
+    Public Sub FetchData(records As Dictionary(Of String, GetCategory))
+        For Each item As KeyValuePair(Of String, GetCategory) In records
+
+            Guna2ComboBox1.Items.Add(item.Value.Name)
+
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' mathprofit collects material cost (shown in Guna2TextBox3), and mathprice collects the
+    ''' remainder (Guna2TextBox4). Their sum is the total.
+    ''' </summary>
+    Private Sub Guna2GradientButton3_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton3.Click
+        mathprofit = 0
+        mathprice = 0
+        ' Cleared first so repeated clicks rebuild the list instead of appending to it.
+        Guna2TextBox6.Text = ""
+        If Guna2ComboBox2.Text = "None" Then
+        Else
+            Guna2TextBox6.Text += Guna2ComboBox2.Text + " Engine Repaint "
+            If Guna2ComboBox2.Text = "Repainted" Then
+                mathprice += EngineC1
+                mathprofit += engineglass1
+            ElseIf Guna2ComboBox2.Text = "Crumpled" Then
+                mathprice += EngineC2
+                mathprofit += engineglass2
+            ElseIf Guna2ComboBox2.Text = "Multiple Damage" Then
+                mathprice += EngineC3
+                mathprofit += engineglass3
+            ElseIf Guna2ComboBox2.Text = "Repainted Engine & Crumpled Body" Then
+                mathprice += EngineC4
+                mathprofit += engineglass4
+            ElseIf Guna2ComboBox2.Text = "Repainted Engine & Multiple Damage on Body" Then
+                mathprice += EngineC5
+                mathprofit += engineglass5
+            End If
+        End If
+
+        If Guna2ComboBox3.Text = "None" Then
+        Else
+            Guna2TextBox6.Text += Guna2ComboBox3.Text + " Body Repair "
+            If Guna2ComboBox3.Text = "Repainted" Then
+                mathprice += BodyC1
+                mathprofit += bodyprice1
+            ElseIf Guna2ComboBox3.Text = "Crumpled" Then
+                mathprice += BodyC2
+                mathprofit += bodyprice2
+            ElseIf Guna2ComboBox3.Text = "Multiple Damage" Then
+                mathprice += BodyC3
+                mathprofit += bodyprice3
+            ElseIf Guna2ComboBox3.Text = "Repainted Engine & Crumpled Body" Then
+                mathprice += BodyC4
+                mathprofit += bodyprice4
+            ElseIf Guna2ComboBox3.Text = "Repainted Engine & Multiple Damage on Body" Then
+                mathprice += BodyC5
+                mathprofit += bodyprice5
+            End If
+        End If
+
+        ' The "0" text is compared with the number 0 through late-bound conversion.
+        If Guna2ComboBox6.Text = 0 Then
+        Else
+            Guna2TextBox6.Text += Guna2ComboBox6.Text + " Doors "
+            ' For counts, the total is always count × unit price, split into material and
+            ' remainder. For example, 2 doors with crash1 = 500 and Scrap = 100 give material 200
+            ' and remainder 1000 − 200 = 800, for a total of 1000.
+            mathprofit += CInt(Guna2ComboBox6.Text) * Scrap
+            mathprice += (Guna2ComboBox6.Text * crash1) - (CInt(Guna2ComboBox6.Text) * Scrap)
+        End If
+
+        If Guna2ComboBox7.Text = 0 Then
+        Else
+            Guna2TextBox6.Text += Guna2ComboBox7.Text + " Windows "
+            mathprofit += CInt(Guna2ComboBox7.Text) * glassprice
+            mathprice += (Guna2ComboBox7.Text * epoxyrepair) - (CInt(Guna2ComboBox7.Text) * glassprice)
+        End If
+        If Guna2ComboBox8.Text = 0 Then
+        Else
+            Guna2TextBox6.Text += Guna2ComboBox8.Text + " Tyres "
+            mathprofit += CInt(Guna2ComboBox8.Text) * rubberprice
+            mathprice += (Guna2ComboBox8.Text * tyreprice) - (CInt(Guna2ComboBox8.Text) * rubberprice)
+        End If
+
+        Guna2TextBox3.Text = mathprofit
+        Guna2TextBox4.Text = mathprice
+        Guna2TextBox5.Text = mathprofit + mathprice
+
+    End Sub
+
+    ''' <summary>
+    ''' Runs whether or not the save succeeded, because DoWork catches every exception.
+    ''' </summary>
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        Guna2WinProgressIndicator1.Stop()
+        Guna2WinProgressIndicator1.Visible = False
+        Login.Guna2ControlBox1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Sets timeStamp as 14 digits in the form yyyyMMddHHmmss. If the time request or zone lookup
+    ''' fails, it falls back to the local clock.
+    ''' </summary>
+    Private Async Function NtpTimeSync() As Task
+        Try
+            Dim client = New NtpClient("fF1QI0tCO8iSW4Ap4mzH")
+            Dim result As RequestTimeResult = Await client.RequestTimeAsync()
+            Dim currentTime As DateTime = DateTime.Now
+            currentTime = TimeZoneInfo.ConvertTimeFromUtc(result.NtpTime, TimeZoneInfo.FindSystemTimeZoneById("nfnaQB0Q9qXlTLOos1kR"))
+            timeStamp = currentTime.ToString("yyyyMMddHHmmss")
+        Catch ex As Exception
+            Dim Y As DateTime = DateTime.Now
+            timeStamp = Y.ToString("yyyyMMddHHmmss")
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show(ex.ToString())
+        End Try
+    End Function
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Try
+            ' Blocks the worker until timeStamp is set, because the record below reads it.
+            NtpTimeSync().Wait()
+            Dim get1 As Transaction = New Transaction()
+            Dim res As FirebaseResponse = client.Get("TRANSACTION_PATH")
+            get1 = res.ResultAs(Of Transaction)()
+            ' The new ID is the stored one plus 1. For example, a stored 41 gives 42.
+            TransactionID = get1.Transaction_ID
+            TransactionID = TransactionID + 1
+            Dim InfoRC As InsData = New InsData()
+            InfoRC.Vehicle_Name = plate
+            InfoRC.Vehicle_Plate_Number = platenumber
+            InfoRC.Customer_Name = customer
+            InfoRC.Material_Price = materialcost
+            InfoRC.Profit = profit
+            InfoRC.Repair_Cost = vehiclecost
+            InfoRC.Repaired_By = repairedBy
+            InfoRC.Engine_Damage = engined
+            ' tyrerepaired holds the body damage choice from Guna2ComboBox3.
+            InfoRC.Body_Damage = tyrerepaired
+            InfoRC.Materials_Used = Vehiclerepaired
+            InfoRC.TimeStamp = timeStamp.ToString
+            InfoRC.TID = TransactionID.ToString
+            Dim data As InsData = InfoRC
+            Dim get_transaction As Transaction = New Transaction()
+            get_transaction.Transaction_ID = TransactionID
+            Dim get_transaction1 As Transaction = get_transaction
+            ' The counter is written before the record, which is stored under a key ending in the
+            ' new ID.
+            Dim setter As SetResponse = client.Set("JPU-cNt-8IhCQ9AKi-ZO", get_transaction1)
+            Dim setter1 As SetResponse = client.Set("rF2xIN3mNdwB7mOoRG_y" & TransactionID.ToString, data)
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show("QB1SiOzFp2R6KXxe9gUO")
+        Catch ex As Exception
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show(ex.ToString())
+        End Try
+    End Sub
+End Class

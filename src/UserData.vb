@@ -1,0 +1,31 @@
+Imports WelbeVan.Forms
+Imports Guna.UI2.WinForms
+
+Public Class UserData
+    Public Property username As String
+    Public Property password As String
+    Public Property discordid As String
+    Public Property charactername As String
+    Private Shared extraData As String = "Error_1"
+
+    Public Shared Sub ShowError()
+        Login.Guna2MessageDialog1.Show(extraData)
+    End Sub
+
+    Public Shared Function IsEqual(user1 As UserData, user2 As UserData)
+        If (user1 Is Nothing Or user2 Is Nothing) Then
+            extraData = "Error_1"
+            Return False
+        End If
+        If Not (user1.username = user2.username) Then
+            extraData = "Error_2"
+            Return False
+        End If
+        If Not (user1.password = user2.password) Then
+            extraData = "Error_6"
+            Return False
+        End If
+
+        Return True
+    End Function
+End Class
