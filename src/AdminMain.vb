@@ -14,7 +14,7 @@ Public Class AdminMain
 
     Dim firebaseConfig As New FirebaseConfig With {
             .AuthSecret = "YOUR_FIREBASE_AUTH_SECRET",
-            .BasePath = "https://billing-records.example/"
+            .BasePath = If(Environment.GetEnvironmentVariable("WELBEVAN_DATABASE"), "https://billing-records.example/")
         }
 
     Dim client As IFirebaseClient

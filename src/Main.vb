@@ -28,7 +28,7 @@ Public Class Main
 
     ReadOnly config As New FirebaseConfig With {
            .AuthSecret = "YOUR_FIREBASE_AUTH_SECRET",
-           .BasePath = "https://billing-db.example/"
+           .BasePath = If(Environment.GetEnvironmentVariable("WELBEVAN_DATABASE"), "https://billing-db.example/")
        }
     Dim client As IFirebaseClient
 
