@@ -164,7 +164,7 @@ Public Class AdminMain
             Dim uniqueRecordId As Object = Guna2DataGridView1.SelectedRows(0).Cells(11).Value
             ' client is assigned only in GetDataFromDatabase, so deleting relies on a fetch having
             ' run first, as the Load handler does.
-            Dim response As FirebaseResponse = client.Delete("是" + uniqueRecordId)
+            Dim response As FirebaseResponse = client.Delete("寿/" + uniqueRecordId)
 
             ' Show the dialog
             My.Forms.Main.Guna2MessageDialog1.Buttons = MessageDialogButtons.OK

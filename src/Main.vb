@@ -353,7 +353,7 @@ Public Class Main
             ' Blocks the worker until timeStamp is set, because the record below reads it.
             NtpTimeSync().Wait()
             Dim get1 As Transaction = New Transaction()
-            Dim res As FirebaseResponse = client.Get("TRANSACTION_PATH")
+            Dim res As FirebaseResponse = client.Get("JPU-cNt-8IhCQ9AKi-ZO")
             get1 = res.ResultAs(Of Transaction)()
             ' The new ID is the stored one plus 1. For example, a stored 41 gives 42.
             TransactionID = get1.Transaction_ID
@@ -376,10 +376,10 @@ Public Class Main
             Dim get_transaction As Transaction = New Transaction()
             get_transaction.Transaction_ID = TransactionID
             Dim get_transaction1 As Transaction = get_transaction
-            ' The counter is written before the record, which is stored under a key ending in the
-            ' new ID.
+            ' The counter is written before the record, which is stored under the list node that
+            ' AdminMain reads, keyed by the new ID.
             Dim setter As SetResponse = client.Set("JPU-cNt-8IhCQ9AKi-ZO", get_transaction1)
-            Dim setter1 As SetResponse = client.Set("rF2xIN3mNdwB7mOoRG_y" & TransactionID.ToString, data)
+            Dim setter1 As SetResponse = client.Set("寿/" & TransactionID.ToString, data)
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Guna2MessageDialog1.Show("QB1SiOzFp2R6KXxe9gUO")
         Catch ex As Exception
