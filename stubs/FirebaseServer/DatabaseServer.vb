@@ -43,7 +43,7 @@ Public Class DatabaseServer
                     body = reader.ReadToEnd()
                 End Using
                 Dim keys = Uri.UnescapeDataString(context.Request.Url.AbsolutePath).Replace(".json", "").Split({"/"c}, StringSplitOptions.RemoveEmptyEntries)
-                reply = Answer(context.Request.HttpMethod, keys, body).ToString()
+                reply = Answer(context.Request.HttpMethod, keys, body).ToString(Newtonsoft.Json.Formatting.None)
             Catch ex As Exception
                 context.Response.StatusCode = 400
                 reply = ex.Message

@@ -162,6 +162,11 @@ Namespace Guna.UI2.WinForms
     Public Class Guna2DataGridView
         Inherits DataGridView
 
+        ' A click selects the whole row, so that SelectedRows holds the record clicked.
+        Public Sub New()
+            SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        End Sub
+
         Public ReadOnly Property ThemeStyle As New DataGridViewTheme
     End Class
 
