@@ -167,6 +167,21 @@ Namespace Guna.UI2.WinForms
             SelectionMode = DataGridViewSelectionMode.FullRowSelect
         End Sub
 
+        ' Mono draws no text that is taller than its row: the rows are made tall enough for the
+        ' cell fonts before any is added.
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Dim fonts = {DefaultCellStyle.Font, AlternatingRowsDefaultCellStyle.Font}.Where(Function(font) font IsNot Nothing)
+            RowTemplate.Height = Math.Max(RowTemplate.Height, fonts.Max(Function(font) font.Height) + 10)
+        End Sub
+
+        ' Mono sizes AllCells columns before the added rows hold their values, so they are sized
+        ' again once the values are in.
+        Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
+            MyBase.OnRowsAdded(e)
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)))
+        End Sub
+
         Public ReadOnly Property ThemeStyle As New DataGridViewTheme
     End Class
 
