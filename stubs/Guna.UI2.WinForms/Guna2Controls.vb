@@ -52,22 +52,13 @@ Namespace Guna.UI2.WinForms
     End Class
 
     Public Class Guna2ControlBox
-        Inherits Button
+        Inherits Guna2GradientButton
 
         Public Sub New()
             Text = "X"
         End Sub
 
         Public Property IconColor As Color
-
-        Public Property FillColor As Color
-            Get
-                Return BackColor
-            End Get
-            Set(value As Color)
-                BackColor = value
-            End Set
-        End Property
 
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
