@@ -8,7 +8,7 @@ Imports System.Threading
 Imports Newtonsoft.Json.Linq
 
 ''' <summary>
-''' Each test runs the program's forms on a thread of its own, against a database stand-in loaded
+''' Each test runs the program's forms on the one forms' thread, against a database stand-in loaded
 ''' fresh from its data file, and answers the dialogs that the program shows.
 ''' </summary>
 Public MustInherit Class ProgramTest
@@ -54,19 +54,17 @@ Public MustInherit Class ProgramTest
     ''' Mono's Windows Forms send a worker's completion to the first thread that made a form.
     ''' </summary>
     Private Shared ReadOnly work As New BlockingCollection(Of Action)
-    Private Shared ReadOnly ui As Thread = StartUiThread()
 
-    Private Shared Function StartUiThread() As Thread
-        Dim thread As New Thread(
+    Shared Sub New()
+        Dim formsThread As New Thread(
             Sub()
                 For Each item In work.GetConsumingEnumerable()
                     item()
                 Next
             End Sub) With {.IsBackground = True}
-        thread.SetApartmentState(ApartmentState.STA)
-        thread.Start()
-        Return thread
-    End Function
+        formsThread.SetApartmentState(ApartmentState.STA)
+        formsThread.Start()
+    End Sub
 
     ''' <summary>Runs body on the forms' thread, then closes the forms that it opened.</summary>
     Protected Sub OnUiThread(body As Action)
