@@ -69,7 +69,7 @@ Namespace FireSharp
         Private Function Send(method As String, path As String, body As String) As String
             Dim address = config.BasePath.TrimEnd("/"c) & "/" & path.Trim("/"c) & ".json?auth=" & Uri.EscapeDataString(config.AuthSecret)
             Using web As New WebClient With {.Encoding = Encoding.UTF8}
-                If body Is Nothing AndAlso method = "GET" Then Return web.DownloadString(address)
+                If method = "GET" Then Return web.DownloadString(address)
                 Return web.UploadString(address, method, If(body, ""))
             End Using
         End Function
