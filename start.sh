@@ -4,6 +4,7 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build src/WelbeVan.vbproj -v q -nologo
+dotnet build stubs/FirebaseServer/FirebaseServer.vbproj -v q -nologo
 mono stubs/FirebaseServer/bin/Debug/net48/FirebaseServer.exe 18471 &
 server=$!
 trap 'kill $server' EXIT
