@@ -344,7 +344,7 @@ Public Class Main
             Dim Y As DateTime = DateTime.Now
             timeStamp = Y.ToString("yyyyMMddHHmmss")
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
-            Guna2MessageDialog1.Show(ex.ToString())
+            Invoke(Sub() Guna2MessageDialog1.Show(ex.ToString()))
         End Try
     End Function
 
@@ -381,10 +381,10 @@ Public Class Main
             Dim setter As SetResponse = client.Set("JPU-cNt-8IhCQ9AKi-ZO", get_transaction1)
             Dim setter1 As SetResponse = client.Set("寿/" & TransactionID.ToString, data)
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
-            Guna2MessageDialog1.Show("QB1SiOzFp2R6KXxe9gUO")
+            Invoke(Sub() Guna2MessageDialog1.Show("QB1SiOzFp2R6KXxe9gUO"))
         Catch ex As Exception
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
-            Guna2MessageDialog1.Show(ex.ToString())
+            Invoke(Sub() Guna2MessageDialog1.Show(ex.ToString()))
         End Try
     End Sub
 End Class

@@ -21,6 +21,8 @@ Public MustInherit Class ProgramTest
 
     ''' <summary>The text of each message dialog, in the order shown.</summary>
     Protected ReadOnly Shown As New List(Of String)
+    ''' <summary>The text of each message dialog shown from a thread other than the forms' thread.</summary>
+    Protected ReadOnly ShownOffThread As New List(Of String)
     ''' <summary>The answer that each message dialog gets.</summary>
     Protected Reply As DialogResult = DialogResult.Yes
     ''' <summary>The folder that the folder picker is answered with.</summary>
@@ -98,6 +100,7 @@ Public MustInherit Class ProgramTest
                     answered.Add(form)
                     Shown.Add(CStr(form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)))
                     WhileShown(Shown.Last())
+                    If form.InvokeRequired Then ShownOffThread.Add(Shown.Last())
                     form.DialogResult = Reply
                 Case "DialogForm"
                     answered.Add(form)

@@ -37,6 +37,7 @@ Public Class SaveTests
         Assert.Equal(Question, Shown.First())
         Assert.Contains(Global.App.Strings.StringPool.겑걱(), Shown)
         Assert.Contains("QB1SiOzFp2R6KXxe9gUO", Shown)
+        Assert.Empty(ShownOffThread)
         Assert.Equal(42, CInt(Read("JPU-cNt-8IhCQ9AKi-ZO")("Transaction_ID")))
         Dim record = Read("寿/42")
         Assert.Equal({"Astra Falcon Sedan ", "WBV 100", "Jo Driver", "mechanic", "2 Doors ", "200", "800", "1000", "None", "None", "42"},

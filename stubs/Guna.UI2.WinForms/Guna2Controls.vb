@@ -235,11 +235,6 @@ Namespace Guna.UI2.WinForms
         End Function
 
         Public Function Show(text As String, caption As String) As DialogResult
-            ' A call from a worker thread shows the dialog on the thread that runs the forms.
-            Dim forms = Application.OpenForms
-            If forms.Count > 0 AndAlso forms(0).InvokeRequired Then
-                Return CType(forms(0).Invoke(Function() Show(text, caption)), DialogResult)
-            End If
             Return MessageBox.Show(text, caption, CType(Buttons, MessageBoxButtons), CType(Icon, MessageBoxIcon))
         End Function
     End Class
