@@ -44,7 +44,7 @@ Public Class SaveTests
                      {"Vehicle_Name", "Vehicle_Plate_Number", "Customer_Name", "Repaired_By", "Materials_Used", "Material_Price", "Profit", "Repair_Cost", "Engine_Damage", "Body_Damage", "TID"}.Select(Function(field) CStr(record(field))))
         Assert.Matches("^\d{14}$", CStr(record("TimeStamp")))
         Dim posted = CType(Read("08GKkXrA4e74STGegg1A"), JObject).Properties().Single().Value
-        Assert.Matches("^\*\*Mosleys Billing Reciept for\*\* Astra Falcon Sedan .* \*\*By\*\* 100200300$", CStr(posted(Global.App.Strings.StringPool.겑겓())))
+        Assert.Equal("**Mosleys Billing Reciept for** Astra Falcon Sedan  **Plate Number** WBV 100 **Customer** Jo Driver **Material Cost** 200 **Profit** 800 **Total Paid** 1000 **Engine Damage** None **Body Damage** None **MaterialsUsed** 2 Doors  **By** 100200300", CStr(posted(Global.App.Strings.StringPool.겑겓())))
     End Sub
 
     <Fact>
