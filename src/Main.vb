@@ -127,15 +127,6 @@ Public Class Main
                 Guna2MessageDialog1.Buttons = MessageDialogButtons.YesNo
                 Dim messageresult As MsgBoxResult = Guna2MessageDialog1.Show("Save & Create Reciept?", "Warning")
                 If messageresult = MsgBoxResult.Yes Then
-                    plate = Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + " "
-                    platenumber = Guna2TextBox2.Text
-                    customer = Guna2TextBox7.Text
-                    materialcost = Guna2TextBox3.Text
-                    profit = Guna2TextBox4.Text
-                    vehiclecost = Guna2TextBox5.Text
-                    engined = Guna2ComboBox2.Text
-                    tyrerepaired = Guna2ComboBox3.Text
-                    Vehiclerepaired = Guna2TextBox6.Text
                     ' Stays disabled until RunWorkerCompleted turns it back on.
                     Login.Guna2ControlBox1.Enabled = False
                     ' A click while a save is still running starts no second save.
@@ -143,6 +134,15 @@ Public Class Main
                         BackgroundWorker1.CancelAsync()
                         Exit Sub
                     Else
+                        plate = Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + " "
+                        platenumber = Guna2TextBox2.Text
+                        customer = Guna2TextBox7.Text
+                        materialcost = Guna2TextBox3.Text
+                        profit = Guna2TextBox4.Text
+                        vehiclecost = Guna2TextBox5.Text
+                        engined = Guna2ComboBox2.Text
+                        tyrerepaired = Guna2ComboBox3.Text
+                        Vehiclerepaired = Guna2TextBox6.Text
                         BackgroundWorker1.RunWorkerAsync()
                         Guna2WinProgressIndicator1.Visible = True
                         Guna2WinProgressIndicator1.Start()
