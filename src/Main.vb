@@ -224,7 +224,8 @@ Public Class Main
             bodyprice4 = result.BMC4
             bodyprice5 = result.BMC5
         Catch ex As Exception
-            'Not Important
+            Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
+            Guna2MessageDialog1.Show(ex.ToString())
         End Try
     End Sub
 
