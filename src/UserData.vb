@@ -1,4 +1,3 @@
-Imports WelbeVan.Forms
 Imports Guna.UI2.WinForms
 
 Public Class UserData
@@ -6,23 +5,23 @@ Public Class UserData
     Public Property password As String
     Public Property discordid As String
     Public Property charactername As String
-    Private Shared extraData As String = "Error_1"
+    Private Shared errorCode As String = "Error_1"
 
     Public Shared Sub ShowError()
-        Login.Guna2MessageDialog1.Show(extraData)
+        Login.Guna2MessageDialog1.Show(errorCode)
     End Sub
 
     Public Shared Function IsEqual(user1 As UserData, user2 As UserData)
         If (user1 Is Nothing Or user2 Is Nothing) Then
-            extraData = "Error_1"
+            errorCode = "Error_1"
             Return False
         End If
         If Not (user1.username = user2.username) Then
-            extraData = "Error_2"
+            errorCode = "Error_2"
             Return False
         End If
         If Not (user1.password = user2.password) Then
-            extraData = "Error_6"
+            errorCode = "Error_6"
             Return False
         End If
 
