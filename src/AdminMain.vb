@@ -1,9 +1,7 @@
-Imports System.Data.SqlClient
 Imports iTextSharp.text
 Imports iTextSharp.text.pdf
 Imports System.IO
 Imports Guna.UI2.WinForms
-Imports System.Net.Mail
 Imports FireSharp
 Imports FireSharp.Config
 Imports FireSharp.Interfaces
