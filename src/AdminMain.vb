@@ -75,12 +75,11 @@ Public Class AdminMain
         Next
 
         Dim value As String = "寂"
-        Dim columnCount = 0
         For Each row As DataGridViewRow In Me.Guna2DataGridView1.Rows
             For Each cell As DataGridViewCell In row.Cells
                 value = cell.FormattedValue
 
-                pdfTable.AddCell(Convert.ToString(value))
+                pdfTable.AddCell(value)
 
 
             Next
@@ -88,13 +87,12 @@ Public Class AdminMain
 
         Dim folder As FolderBrowserDialog = New FolderBrowserDialog()
 
-        Dim byFolder As DialogResult = folder.ShowDialog()
+        folder.ShowDialog()
 
         ' Cancelling the dialog leaves SelectedPath empty, so no file is written.
         If Not folder.SelectedPath.Equals(String.Empty) Then
 
 
-            Dim currentTime As String = Now.ToString()
             ' FileMode.Create overwrites an existing file of the same name.
             Using stream As FileStream = New FileStream(folder.SelectedPath + "下", FileMode.Create)
                 Dim pdfDoc = New Document(PageSize.A1, 10, 10, 10, 0)
@@ -152,9 +150,8 @@ Public Class AdminMain
 
         ' Prompt the user to confirm deletion
         My.Forms.Main.Guna2MessageDialog1.Buttons = MessageDialogButtons.YesNo
-        ' Show returns a DialogResult. The cast works because Yes is 6 in both DialogResult and
-        ' MsgBoxResult.
-        Dim result As MsgBoxResult = CType(My.Forms.Main.Guna2MessageDialog1.Show("此怎么办", "笨"), MsgBoxResult)
+        ' Show returns a DialogResult, which converts to MsgBoxResult because Yes is 6 in both.
+        Dim result As MsgBoxResult = My.Forms.Main.Guna2MessageDialog1.Show("此怎么办", "笨")
         If result = MsgBoxResult.Yes Then
             ' Cells(11) is the twelfth grid column, Transaction_ID, as laid out by the designer's
             ' AddRange order. Reordering or inserting columns changes which value is used as the
@@ -162,7 +159,7 @@ Public Class AdminMain
             Dim uniqueRecordId As Object = Guna2DataGridView1.SelectedRows(0).Cells(11).Value
             ' client is assigned only in GetDataFromDatabase, so deleting relies on a fetch having
             ' run first, as the Load handler does.
-            Dim response As FirebaseResponse = client.Delete("寿/" + uniqueRecordId)
+            client.Delete("寿/" + uniqueRecordId)
 
             ' Show the dialog
             My.Forms.Main.Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
