@@ -34,8 +34,8 @@ Public Class AdminMain
             ' below reports it.
             For Each record In records
 
-                ' The argument order must match the column order in the designer. TID has to stay
-                ' last so the delete handler's Cells(11) finds it.
+                ' The argument order must match the column order in the designer, with TID in the
+                ' Transaction_ID column that the delete handler reads.
                 Guna2DataGridView1.Rows.Add(record.Value.Repaired_By, record.Value.Vehicle_Name, record.Value.Vehicle_Plate_Number, record.Value.Customer_Name, record.Value.Materials_Used, record.Value.Material_Price, record.Value.Profit, record.Value.Repair_Cost, record.Value.Engine_Damage, record.Value.Body_Damage, record.Value.TimeStamp, record.Value.TID)
 
             Next
@@ -153,10 +153,8 @@ Public Class AdminMain
         ' Show returns a DialogResult, which converts to MsgBoxResult because Yes is 6 in both.
         Dim result As MsgBoxResult = My.Forms.Main.Guna2MessageDialog1.Show("此怎么办", "笨")
         If result = MsgBoxResult.Yes Then
-            ' Cells(11) is the twelfth grid column, Transaction_ID, as laid out by the designer's
-            ' AddRange order. Reordering or inserting columns changes which value is used as the
-            ' record key.
-            Dim uniqueRecordId As Object = Guna2DataGridView1.SelectedRows(0).Cells(11).Value
+            ' The Transaction_ID column holds the record key.
+            Dim uniqueRecordId As Object = Guna2DataGridView1.SelectedRows(0).Cells(Transaction_ID.Index).Value
             ' client is assigned only in GetDataFromDatabase, so deleting relies on a fetch having
             ' run first, as the Load handler does.
             client.Delete("寿/" + uniqueRecordId)
