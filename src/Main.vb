@@ -10,13 +10,13 @@ Imports Guna.UI2.WinForms
 
 Public Class Main
     ''' <summary>
-    ''' Prices for the chosen model (EngineC*, BodyC*, crash1, epoxyrepair, tyreprice) are filled in
+    ''' Prices for the chosen model (EngineC*, BodyC*, doorprice, windowprice, tyreprice) are filled in
     ''' when a model is picked. Material prices are filled in once at load.
     ''' </summary>
     Dim TransactionID As Integer = 0, rubberprice As Integer, glassprice As Integer, EngineC1 As Integer, EngineC2 As Integer, EngineC3 As Integer, EngineC4 As Integer, EngineC5 As Integer, BodyC1 As Integer, BodyC2 As Integer, BodyC3 As Integer, BodyC4 As Integer, BodyC5 As Integer
-    Dim crash1 As Integer, epoxyrepair As Integer, tyreprice As Integer, engineglass1 As Integer, engineglass2 As Integer, engineglass3 As Integer, engineglass4 As Integer, engineglass5 As Integer, bodyprice1 As Integer, bodyprice2 As Integer, bodyprice3 As Integer, bodyprice4 As Integer, bodyprice5 As Integer, Scrap As Integer
-    Dim mathprofit As Integer = 0
-    Dim mathprice As Integer = 0
+    Dim doorprice As Integer, windowprice As Integer, tyreprice As Integer, enginematerial1 As Integer, enginematerial2 As Integer, enginematerial3 As Integer, enginematerial4 As Integer, enginematerial5 As Integer, bodymaterial1 As Integer, bodymaterial2 As Integer, bodymaterial3 As Integer, bodymaterial4 As Integer, bodymaterial5 As Integer, Scrap As Integer
+    Dim materialtotal As Integer = 0
+    Dim profittotal As Integer = 0
     ''' <summary>
     ''' A snapshot of the form is taken on the UI thread before the worker starts, so DoWork reads
     ''' these fields and not the controls.
@@ -180,8 +180,8 @@ Public Class Main
             BodyC3 = result.Body3
             BodyC4 = result.Body4
             BodyC5 = result.Body5
-            crash1 = result.Door
-            epoxyrepair = result.Window
+            doorprice = result.Door
+            windowprice = result.Window
             tyreprice = result.Tyre
             Guna2ComboBox2.Enabled = True
             Guna2ComboBox3.Enabled = True
@@ -213,16 +213,16 @@ Public Class Main
             glassprice = result.Glass
             rubberprice = result.Rubber
             Scrap = result.Scrap
-            engineglass1 = result.EMC1
-            engineglass2 = result.EMC2
-            engineglass3 = result.EMC3
-            engineglass4 = result.EMC4
-            engineglass5 = result.EMC5
-            bodyprice1 = result.BMC1
-            bodyprice2 = result.BMC2
-            bodyprice3 = result.BMC3
-            bodyprice4 = result.BMC4
-            bodyprice5 = result.BMC5
+            enginematerial1 = result.EMC1
+            enginematerial2 = result.EMC2
+            enginematerial3 = result.EMC3
+            enginematerial4 = result.EMC4
+            enginematerial5 = result.EMC5
+            bodymaterial1 = result.BMC1
+            bodymaterial2 = result.BMC2
+            bodymaterial3 = result.BMC3
+            bodymaterial4 = result.BMC4
+            bodymaterial5 = result.BMC5
         Catch ex As Exception
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Guna2MessageDialog1.Show(ex.ToString())
@@ -241,32 +241,32 @@ Public Class Main
     End Sub
 
     ''' <summary>
-    ''' mathprofit collects material cost (shown in Guna2TextBox3), and mathprice collects the
+    ''' materialtotal collects material cost (shown in Guna2TextBox3), and profittotal collects the
     ''' remainder (Guna2TextBox4). Their sum is the total.
     ''' </summary>
     Private Sub Guna2GradientButton3_Click(sender As Object, e As EventArgs) Handles Guna2GradientButton3.Click
-        mathprofit = 0
-        mathprice = 0
+        materialtotal = 0
+        profittotal = 0
         ' Cleared first so repeated clicks rebuild the list instead of appending to it.
         Guna2TextBox6.Text = ""
         If Guna2ComboBox2.Text = "None" Then
         Else
             Guna2TextBox6.Text += Guna2ComboBox2.Text + " Engine Repaint "
             If Guna2ComboBox2.Text = "Repainted" Then
-                mathprice += EngineC1
-                mathprofit += engineglass1
+                profittotal += EngineC1
+                materialtotal += enginematerial1
             ElseIf Guna2ComboBox2.Text = "Crumpled" Then
-                mathprice += EngineC2
-                mathprofit += engineglass2
+                profittotal += EngineC2
+                materialtotal += enginematerial2
             ElseIf Guna2ComboBox2.Text = "Multiple Damage" Then
-                mathprice += EngineC3
-                mathprofit += engineglass3
+                profittotal += EngineC3
+                materialtotal += enginematerial3
             ElseIf Guna2ComboBox2.Text = "Repainted Engine & Crumpled Body" Then
-                mathprice += EngineC4
-                mathprofit += engineglass4
+                profittotal += EngineC4
+                materialtotal += enginematerial4
             ElseIf Guna2ComboBox2.Text = "Repainted Engine & Multiple Damage on Body" Then
-                mathprice += EngineC5
-                mathprofit += engineglass5
+                profittotal += EngineC5
+                materialtotal += enginematerial5
             End If
         End If
 
@@ -274,20 +274,20 @@ Public Class Main
         Else
             Guna2TextBox6.Text += Guna2ComboBox3.Text + " Body Repair "
             If Guna2ComboBox3.Text = "Repainted" Then
-                mathprice += BodyC1
-                mathprofit += bodyprice1
+                profittotal += BodyC1
+                materialtotal += bodymaterial1
             ElseIf Guna2ComboBox3.Text = "Crumpled" Then
-                mathprice += BodyC2
-                mathprofit += bodyprice2
+                profittotal += BodyC2
+                materialtotal += bodymaterial2
             ElseIf Guna2ComboBox3.Text = "Multiple Damage" Then
-                mathprice += BodyC3
-                mathprofit += bodyprice3
+                profittotal += BodyC3
+                materialtotal += bodymaterial3
             ElseIf Guna2ComboBox3.Text = "Repainted Engine & Crumpled Body" Then
-                mathprice += BodyC4
-                mathprofit += bodyprice4
+                profittotal += BodyC4
+                materialtotal += bodymaterial4
             ElseIf Guna2ComboBox3.Text = "Repainted Engine & Multiple Damage on Body" Then
-                mathprice += BodyC5
-                mathprofit += bodyprice5
+                profittotal += BodyC5
+                materialtotal += bodymaterial5
             End If
         End If
 
@@ -296,28 +296,28 @@ Public Class Main
         Else
             Guna2TextBox6.Text += Guna2ComboBox6.Text + " Doors "
             ' For counts, the total is always count × unit price, split into material and
-            ' remainder. For example, 2 doors with crash1 = 500 and Scrap = 100 give material 200
+            ' remainder. For example, 2 doors with doorprice = 500 and Scrap = 100 give material 200
             ' and remainder 1000 − 200 = 800, for a total of 1000.
-            mathprofit += CInt(Guna2ComboBox6.Text) * Scrap
-            mathprice += (Guna2ComboBox6.Text * crash1) - (CInt(Guna2ComboBox6.Text) * Scrap)
+            materialtotal += CInt(Guna2ComboBox6.Text) * Scrap
+            profittotal += (Guna2ComboBox6.Text * doorprice) - (CInt(Guna2ComboBox6.Text) * Scrap)
         End If
 
         If Guna2ComboBox7.Text = 0 Then
         Else
             Guna2TextBox6.Text += Guna2ComboBox7.Text + " Windows "
-            mathprofit += CInt(Guna2ComboBox7.Text) * glassprice
-            mathprice += (Guna2ComboBox7.Text * epoxyrepair) - (CInt(Guna2ComboBox7.Text) * glassprice)
+            materialtotal += CInt(Guna2ComboBox7.Text) * glassprice
+            profittotal += (Guna2ComboBox7.Text * windowprice) - (CInt(Guna2ComboBox7.Text) * glassprice)
         End If
         If Guna2ComboBox8.Text = 0 Then
         Else
             Guna2TextBox6.Text += Guna2ComboBox8.Text + " Tyres "
-            mathprofit += CInt(Guna2ComboBox8.Text) * rubberprice
-            mathprice += (Guna2ComboBox8.Text * tyreprice) - (CInt(Guna2ComboBox8.Text) * rubberprice)
+            materialtotal += CInt(Guna2ComboBox8.Text) * rubberprice
+            profittotal += (Guna2ComboBox8.Text * tyreprice) - (CInt(Guna2ComboBox8.Text) * rubberprice)
         End If
 
-        Guna2TextBox3.Text = mathprofit
-        Guna2TextBox4.Text = mathprice
-        Guna2TextBox5.Text = mathprofit + mathprice
+        Guna2TextBox3.Text = materialtotal
+        Guna2TextBox4.Text = profittotal
+        Guna2TextBox5.Text = materialtotal + profittotal
 
     End Sub
 
