@@ -21,9 +21,9 @@ Public Class Main
     ''' A snapshot of the form is taken on the UI thread before the worker starts, so DoWork reads
     ''' these fields and not the controls.
     ''' </summary>
-    Dim plate As Object, platenumber As Object, customer As Object, materialcost As Object, profit As Object, vehiclecost As Object, Vehiclerepaired As Object, engined As Object, tyrerepaired As Object
+    Dim vehiclename As Object, platenumber As Object, customer As Object, materialcost As Object, profit As Object, repaircost As Object, materialsused As Object, enginedamage As Object, bodydamage As Object
     Dim timeStamp As String
-    Dim Engineproduct As AutoCompleteStringCollection = New AutoCompleteStringCollection()
+    Dim modelnames As AutoCompleteStringCollection = New AutoCompleteStringCollection()
     ReadOnly repairedBy As Object = Login.Uname
 
     ReadOnly config As New FirebaseConfig With {
@@ -32,7 +32,7 @@ Public Class Main
        }
     Dim client As IFirebaseClient
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Try
             client = New FireSharp.FirebaseClient(config)
@@ -76,16 +76,16 @@ Public Class Main
             Dim responsex As JToken = JToken.Parse(taskResult.Content)("ROOT_KEY")
 
             For Each item As JToken In responsex("A")
-                Engineproduct.Add(item("Name").ToString())
+                modelnames.Add(item("Name").ToString())
             Next
             For Each item As JToken In responsex("B")
-                Engineproduct.Add(item("Name").ToString())
+                modelnames.Add(item("Name").ToString())
             Next
 
             For Each itema As JToken In responsex("M")
-                Engineproduct.Add(itema("Name").ToString())
+                modelnames.Add(itema("Name").ToString())
             Next
-            Guna2TextBox1.AutoCompleteCustomSource = Engineproduct
+            Guna2TextBox1.AutoCompleteCustomSource = modelnames
         Catch ex As Exception
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Guna2MessageDialog1.Show(ex.ToString())
@@ -134,15 +134,15 @@ Public Class Main
                         BackgroundWorker1.CancelAsync()
                         Exit Sub
                     Else
-                        plate = Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + " "
+                        vehiclename = Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + " "
                         platenumber = Guna2TextBox2.Text
                         customer = Guna2TextBox7.Text
                         materialcost = Guna2TextBox3.Text
                         profit = Guna2TextBox4.Text
-                        vehiclecost = Guna2TextBox5.Text
-                        engined = Guna2ComboBox2.Text
-                        tyrerepaired = Guna2ComboBox3.Text
-                        Vehiclerepaired = Guna2TextBox6.Text
+                        repaircost = Guna2TextBox5.Text
+                        enginedamage = Guna2ComboBox2.Text
+                        bodydamage = Guna2ComboBox3.Text
+                        materialsused = Guna2TextBox6.Text
                         BackgroundWorker1.RunWorkerAsync()
                         Guna2WinProgressIndicator1.Visible = True
                         Guna2WinProgressIndicator1.Start()
@@ -360,17 +360,16 @@ Public Class Main
             TransactionID = get1.Transaction_ID
             TransactionID = TransactionID + 1
             Dim InfoRC As InsData = New InsData()
-            InfoRC.Vehicle_Name = plate
+            InfoRC.Vehicle_Name = vehiclename
             InfoRC.Vehicle_Plate_Number = platenumber
             InfoRC.Customer_Name = customer
             InfoRC.Material_Price = materialcost
             InfoRC.Profit = profit
-            InfoRC.Repair_Cost = vehiclecost
+            InfoRC.Repair_Cost = repaircost
             InfoRC.Repaired_By = repairedBy
-            InfoRC.Engine_Damage = engined
-            ' tyrerepaired holds the body damage choice from Guna2ComboBox3.
-            InfoRC.Body_Damage = tyrerepaired
-            InfoRC.Materials_Used = Vehiclerepaired
+            InfoRC.Engine_Damage = enginedamage
+            InfoRC.Body_Damage = bodydamage
+            InfoRC.Materials_Used = materialsused
             InfoRC.TimeStamp = timeStamp.ToString
             InfoRC.TID = TransactionID.ToString
             Dim data As InsData = InfoRC
