@@ -168,8 +168,7 @@ Public Class Main
     Private Sub Guna2ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Guna2ComboBox1.SelectedIndexChanged
         Try
             Dim res As FirebaseResponse = client.Get("IQitmvUk03PZPNh9CoGM" & Guna2ComboBox1.Text)
-            Dim result As GetCategory = New GetCategory
-            result = res.ResultAs(Of GetCategory)()
+            Dim result As GetCategory = res.ResultAs(Of GetCategory)()
             EngineC1 = result.Engine1
             EngineC2 = result.Engine2
             EngineC3 = result.Engine3
@@ -196,8 +195,6 @@ Public Class Main
                 Guna2ComboBox7.SelectedIndex = 0
                 Guna2ComboBox6.Enabled = False
                 Guna2ComboBox7.Enabled = False
-            Else
-
             End If
         Catch ex As Exception
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
@@ -208,8 +205,7 @@ Public Class Main
     Public Sub GetMaterialPrice(records As Dictionary(Of String, MaterialPrice))
         Try
             Dim res As FirebaseResponse = client.Get("AJ5MkAs1wHQVLFNUkq0p")
-            Dim result As MaterialPrice = New MaterialPrice
-            result = res.ResultAs(Of MaterialPrice)
+            Dim result As MaterialPrice = res.ResultAs(Of MaterialPrice)
             glassprice = result.Glass
             rubberprice = result.Rubber
             Scrap = result.Scrap
@@ -336,14 +332,12 @@ Public Class Main
     ''' </summary>
     Private Async Function NtpTimeSync() As Task
         Try
-            Dim client = New NtpClient("fF1QI0tCO8iSW4Ap4mzH")
-            Dim result As RequestTimeResult = Await client.RequestTimeAsync()
-            Dim currentTime As DateTime = DateTime.Now
-            currentTime = TimeZoneInfo.ConvertTimeFromUtc(result.NtpTime, TimeZoneInfo.FindSystemTimeZoneById("nfnaQB0Q9qXlTLOos1kR"))
+            Dim ntpClient = New NtpClient("fF1QI0tCO8iSW4Ap4mzH")
+            Dim result As RequestTimeResult = Await ntpClient.RequestTimeAsync()
+            Dim currentTime As DateTime = TimeZoneInfo.ConvertTimeFromUtc(result.NtpTime, TimeZoneInfo.FindSystemTimeZoneById("nfnaQB0Q9qXlTLOos1kR"))
             timeStamp = currentTime.ToString("yyyyMMddHHmmss")
         Catch ex As Exception
-            Dim Y As DateTime = DateTime.Now
-            timeStamp = Y.ToString("yyyyMMddHHmmss")
+            timeStamp = DateTime.Now.ToString("yyyyMMddHHmmss")
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Invoke(Sub() Guna2MessageDialog1.Show(ex.ToString()))
         End Try
@@ -353,33 +347,30 @@ Public Class Main
         Try
             ' Blocks the worker until timeStamp is set, because the record below reads it.
             NtpTimeSync().Wait()
-            Dim get1 As Transaction = New Transaction()
             Dim res As FirebaseResponse = client.Get("JPU-cNt-8IhCQ9AKi-ZO")
-            get1 = res.ResultAs(Of Transaction)()
+            Dim stored As Transaction = res.ResultAs(Of Transaction)()
             ' The new ID is the stored one plus 1. For example, a stored 41 gives 42.
-            TransactionID = get1.Transaction_ID
+            TransactionID = stored.Transaction_ID
             TransactionID = TransactionID + 1
-            Dim InfoRC As InsData = New InsData()
-            InfoRC.Vehicle_Name = vehiclename
-            InfoRC.Vehicle_Plate_Number = platenumber
-            InfoRC.Customer_Name = customer
-            InfoRC.Material_Price = materialcost
-            InfoRC.Profit = profit
-            InfoRC.Repair_Cost = repaircost
-            InfoRC.Repaired_By = repairedBy
-            InfoRC.Engine_Damage = enginedamage
-            InfoRC.Body_Damage = bodydamage
-            InfoRC.Materials_Used = materialsused
-            InfoRC.TimeStamp = timeStamp.ToString
-            InfoRC.TID = TransactionID.ToString
-            Dim data As InsData = InfoRC
-            Dim get_transaction As Transaction = New Transaction()
-            get_transaction.Transaction_ID = TransactionID
-            Dim get_transaction1 As Transaction = get_transaction
+            Dim record As InsData = New InsData()
+            record.Vehicle_Name = vehiclename
+            record.Vehicle_Plate_Number = platenumber
+            record.Customer_Name = customer
+            record.Material_Price = materialcost
+            record.Profit = profit
+            record.Repair_Cost = repaircost
+            record.Repaired_By = repairedBy
+            record.Engine_Damage = enginedamage
+            record.Body_Damage = bodydamage
+            record.Materials_Used = materialsused
+            record.TimeStamp = timeStamp
+            record.TID = TransactionID.ToString
+            Dim counter As Transaction = New Transaction()
+            counter.Transaction_ID = TransactionID
             ' The counter is written before the record, which is stored under the list node that
             ' AdminMain reads, keyed by the new ID.
-            Dim setter As SetResponse = client.Set("JPU-cNt-8IhCQ9AKi-ZO", get_transaction1)
-            Dim setter1 As SetResponse = client.Set("寿/" & TransactionID.ToString, data)
+            client.Set("JPU-cNt-8IhCQ9AKi-ZO", counter)
+            client.Set("寿/" & TransactionID.ToString, record)
             Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
             Invoke(Sub() Guna2MessageDialog1.Show("QB1SiOzFp2R6KXxe9gUO"))
         Catch ex As Exception
