@@ -50,8 +50,8 @@ Public Class Main
             Try
                 Dim mRestClient = New RestSharp.RestClient()
                 Dim mRestRequest = New RestSharp.RestRequest(Login.VnmAPI) With {.Method = Method.Get}
-                Dim taskRestResponse = mRestClient.Execute(mRestRequest)
-                LoadDatamaster(taskRestResponse)
+                Dim restResponse = mRestClient.Execute(mRestRequest)
+                LoadDatamaster(restResponse)
 
             Catch ex As Exception
                 Guna2MessageDialog1.Buttons = MessageDialogButtons.OK
@@ -71,19 +71,19 @@ Public Class Main
         End Try
     End Sub
 
-    Private Sub LoadDatamaster(ByVal taskResult As Object)
+    Private Sub LoadDatamaster(ByVal response As Object)
         Try
-            Dim responsex As JToken = JToken.Parse(taskResult.Content)("ROOT_KEY")
+            Dim root As JToken = JToken.Parse(response.Content)("ROOT_KEY")
 
-            For Each item As JToken In responsex("A")
+            For Each item As JToken In root("A")
                 modelnames.Add(item("Name").ToString())
             Next
-            For Each item As JToken In responsex("B")
+            For Each item As JToken In root("B")
                 modelnames.Add(item("Name").ToString())
             Next
 
-            For Each itema As JToken In responsex("M")
-                modelnames.Add(itema("Name").ToString())
+            For Each item As JToken In root("M")
+                modelnames.Add(item("Name").ToString())
             Next
             Guna2TextBox1.AutoCompleteCustomSource = modelnames
         Catch ex As Exception
