@@ -5,9 +5,10 @@ Imports FireSharp.Interfaces
 Public Class Login
     ''' <summary>
     ''' Set by a good sign-in before Main is made: Main records Uname as Repaired_By, ends the chat
-    ''' message with did, posts it to Webhk and reads the model-name suggestions from VnmAPI.
+    ''' message with DiscordId, posts it to Webhk and reads the model-name suggestions from
+    ''' VehicleApi.
     ''' </summary>
-    Public Uname As String, VnmAPI As String, Webhk As String, did As String
+    Public Uname As String, VehicleApi As String, Webhk As String, DiscordId As String
 
     ReadOnly config As New FirebaseConfig With {
            .AuthSecret = "YOUR_FIREBASE_AUTH_SECRET",
@@ -38,10 +39,10 @@ Public Class Login
             End If
 
             Uname = account.username
-            did = account.discordid
+            DiscordId = account.discordid
             Dim hooks As DiscWebvb = client.Get("XyhStm8OmACp8AaTCIqf").ResultAs(Of DiscWebvb)()
             Webhk = hooks.Webhook
-            VnmAPI = hooks.Api
+            VehicleApi = hooks.Api
 
             Dim screen As Form = If(isAdmin, CType(AdminMain, Form), Main)
             screen.TopLevel = False

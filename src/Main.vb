@@ -49,7 +49,7 @@ Public Class Main
             ' still set to their defaults.
             Try
                 Dim mRestClient = New RestSharp.RestClient()
-                Dim mRestRequest = New RestSharp.RestRequest(Login.VnmAPI) With {.Method = Method.Get}
+                Dim mRestRequest = New RestSharp.RestRequest(Login.VehicleApi) With {.Method = Method.Get}
                 Dim restResponse = mRestClient.Execute(mRestRequest)
                 LoadDatamaster(restResponse)
 
@@ -150,7 +150,7 @@ Public Class Main
                         ' starts, without waiting for the save result.
                         Dim webHook As New dWebHook
                         webHook.WebHook = Login.Webhk
-                        webHook.SendMessage("**Mosleys Billing Reciept for** " + Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + "  **Plate Number** " + Guna2TextBox2.Text + " **Customer** " + Guna2TextBox7.Text + " **Material Cost** " + Guna2TextBox3.Text + " **Profit** " + Guna2TextBox4.Text + " **Total Paid** " + Guna2TextBox5.Text + " **Engine Damage** " + Guna2ComboBox2.Text + " **Body Damage** " + Guna2ComboBox3.Text + " **MaterialsUsed** " + Guna2TextBox6.Text + " **By** " + Login.did.ToString())
+                        webHook.SendMessage("**Mosleys Billing Reciept for** " + Guna2TextBox1.Text + " " + Guna2ComboBox1.Text + "  **Plate Number** " + Guna2TextBox2.Text + " **Customer** " + Guna2TextBox7.Text + " **Material Cost** " + Guna2TextBox3.Text + " **Profit** " + Guna2TextBox4.Text + " **Total Paid** " + Guna2TextBox5.Text + " **Engine Damage** " + Guna2ComboBox2.Text + " **Body Damage** " + Guna2ComboBox3.Text + " **MaterialsUsed** " + Guna2TextBox6.Text + " **By** " + Login.DiscordId.ToString())
                     End If
                 End If
             Else

@@ -11,7 +11,7 @@ Public Class SignInTests
                 Assert.False(login.Guna2ShadowPanel1.Visible)
                 Assert.Equal(4, Forms.Main.Guna2ComboBox1.Items.Count)
                 Assert.Equal({"mechanic", "100200300", Database & "08GKkXrA4e74STGegg1A.json", Database & "ezmodAGqEUeH7aGEt8il.json"},
-                             {login.Uname, login.did, login.Webhk, login.VnmAPI})
+                             {login.Uname, login.DiscordId, login.Webhk, login.VehicleApi})
                 Assert.Empty(Shown)
             End Sub)
     End Sub
