@@ -7,10 +7,6 @@ Imports Newtonsoft.Json.Linq
 Public Class AdminTests
     Inherits ProgramTest
 
-    Private Shared Function Listed(grid As DataGridView) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(11).Value)).ToArray()
-    End Function
-
     Private Shared Sub Write(node As String, json As String)
         Using web As New WebClient With {.Encoding = Encoding.UTF8}
             web.UploadString(Database & node & ".json", "PUT", json)

@@ -131,6 +131,11 @@ Public MustInherit Class ProgramTest
         Return login
     End Function
 
+    ''' <summary>The TID of each row of the records grid, in the grid's order.</summary>
+    Protected Shared Function Listed(grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(11).Value)).ToArray()
+    End Function
+
     Protected Shared Function Read(node As String) As JToken
         Using web As New WebClient With {.Encoding = Encoding.UTF8}
             Return JToken.Parse(web.DownloadString(Database & node & ".json"))

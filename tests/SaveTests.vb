@@ -59,11 +59,11 @@ Public Class SaveTests
                 Forms.Main = Nothing
                 SignIn("admin", "admin123")
                 Dim grid = Forms.AdminMain.Guna2DataGridView1
-                Assert.Equal({"41", "42", "43"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(11).Value)))
+                Assert.Equal({"41", "42", "43"}, Listed(grid))
                 grid.ClearSelection()
                 grid.Rows(1).Selected = True
                 Forms.AdminMain.Guna2GradientButton3.PerformClick()
-                Assert.Equal({"41", "43"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(11).Value)))
+                Assert.Equal({"41", "43"}, Listed(grid))
                 Assert.Equal("WBV 200", grid.Rows(1).Cells(2).Value)
             End Sub)
         Assert.Equal(43, CInt(Read("JPU-cNt-8IhCQ9AKi-ZO")("Transaction_ID")))
